@@ -2,7 +2,6 @@ Namespace My
 
     Partial Friend Class MyApplication
 
-        <Global.System.Diagnostics.DebuggerStepThrough()>
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.SBP.SBPmain
         End Sub
