@@ -197,8 +197,8 @@ Public Class SBPmainTests
 
             Window.Show()
             Sizes = Window.Frame(Window)
-            Assert.Equal(CShort((Window.Width - Window.ClientSize.Width) / 2), Sizes.Border)
-            Assert.Equal(CShort(Window.Height - Window.ClientSize.Height - 2 * Sizes.Border), Sizes.Bar)
+            Assert.Equal(Window.ObjectFrame(Window.Width, Window.Height, Window.ClientSize.Width, Window.ClientSize.Height), Sizes)
+            Assert.True(Sizes.Bar > 0)
 
             Plain.Show()
             Sizes = Window.Frame(Plain)
