@@ -417,8 +417,10 @@ Public Class SBPmain
             ' This also catches a click exactly on the centre, where Arc stays 0.
             Button03ResultValue.Text = "Top, Reset image"
             ' A fresh clone is made each time. Assigning BaseImage itself would let the next
-            ' rotation change the stored original.
+            ' rotation change the stored original. The replaced copy is released.
+            ImgBitMap = Button03PictureBox.Image
             Button03PictureBox.Image = BaseImage.Clone
+            ImgBitMap.Dispose()
         ElseIf Mousevector.Arc >= 45 And Mousevector.Arc < 135 Then
             Button03ResultValue.Text = "Right, Turn image 90 degree clockwise"
             ' Rotations act on the current image, so they add up across clicks until a Top click.
