@@ -153,7 +153,7 @@ Public Class SBPmain
 
         Dim ScreenMouse As Coordinate
         Dim FormCoord As Coordinate
-        Dim ObjectFrame As FrameSize
+        Dim WindowFrame As FrameSize
         Dim ButtonCoord As Coordinate
         Dim ButtonMouse As Coordinate
         Dim CenterButton As Coordinate
@@ -174,17 +174,17 @@ Public Class SBPmain
         ScreenMouse.Y = MousePosition.Y
         FormCoord.X = Left
         FormCoord.Y = Top
-        ObjectFrame = Frame(Me)
+        WindowFrame = Frame(Me)
         ButtonCoord.X = SmartButton01.Left
         ButtonCoord.Y = SmartButton01.Top
 
         'calcute mouse location 
         'when mouse enter button it will determine the mouse location 
         'on the button, in this case in the x, y frame
-        ButtonMouse.X = ScreenMouse.X - FormCoord.X - ObjectFrame.Border - ButtonCoord.X
+        ButtonMouse.X = ScreenMouse.X - FormCoord.X - WindowFrame.Border - ButtonCoord.X
         ' Left and Top are relative to the parent, so this holds only while the button sits
         ' directly on the form.
-        ButtonMouse.Y = ScreenMouse.Y - FormCoord.Y - ObjectFrame.Border - ObjectFrame.Bar - ButtonCoord.Y
+        ButtonMouse.Y = ScreenMouse.Y - FormCoord.Y - WindowFrame.Border - WindowFrame.Bar - ButtonCoord.Y
 
         'present mouse button location x,y coordinates
         XposMouse01Value.Text = ButtonMouse.X
@@ -255,7 +255,7 @@ Public Class SBPmain
 
         Dim ScreenMouse As Coordinate
         Dim FormCoord As Coordinate
-        Dim ObjectFrame As FrameSize
+        Dim WindowFrame As FrameSize
         Dim ButtonCoord As Coordinate
         Dim ButtonMouse As Coordinate
 
@@ -264,15 +264,15 @@ Public Class SBPmain
         ScreenMouse.Y = MousePosition.Y
         FormCoord.X = Left
         FormCoord.Y = Top
-        ObjectFrame = Frame(Me)
+        WindowFrame = Frame(Me)
         ButtonCoord.X = SmartButton02.Left
         ButtonCoord.Y = SmartButton02.Top
 
         'calcute mouse location 
         'when mouse enter button it will determine the mouse location 
         'on the button, in this case in the x, y frame
-        ButtonMouse.X = ScreenMouse.X - FormCoord.X - ObjectFrame.Border - ButtonCoord.X
-        ButtonMouse.Y = ScreenMouse.Y - FormCoord.Y - ObjectFrame.Border - ObjectFrame.Bar - ButtonCoord.Y
+        ButtonMouse.X = ScreenMouse.X - FormCoord.X - WindowFrame.Border - ButtonCoord.X
+        ButtonMouse.Y = ScreenMouse.Y - FormCoord.Y - WindowFrame.Border - WindowFrame.Bar - ButtonCoord.Y
 
         'present mouse button location x,y coordinates
         XposMouse02Value.Text = ButtonMouse.X
@@ -376,7 +376,7 @@ Public Class SBPmain
     Private Sub SmartButton03_Click(sender As Object, e As EventArgs) Handles SmartButton03.Click
         Dim ScreenMouse As Coordinate
         Dim FormCoord As Coordinate
-        Dim ObjectFrame As FrameSize
+        Dim WindowFrame As FrameSize
         Dim ButtonCoord As Coordinate
         Dim ButtonMouse As Coordinate
         Dim CenterButton As Coordinate
@@ -388,15 +388,15 @@ Public Class SBPmain
         ScreenMouse.Y = MousePosition.Y
         FormCoord.X = Left
         FormCoord.Y = Top
-        ObjectFrame = Frame(Me)
+        WindowFrame = Frame(Me)
         ButtonCoord.X = SmartButton03.Left
         ButtonCoord.Y = SmartButton03.Top
 
         'calcute mouse location 
         'when mouse enter button it will determine the mouse location 
         'on the button, in this case in the x, y frame
-        ButtonMouse.X = ScreenMouse.X - FormCoord.X - ObjectFrame.Border - ButtonCoord.X
-        ButtonMouse.Y = ScreenMouse.Y - FormCoord.Y - ObjectFrame.Border - ObjectFrame.Bar - ButtonCoord.Y
+        ButtonMouse.X = ScreenMouse.X - FormCoord.X - WindowFrame.Border - ButtonCoord.X
+        ButtonMouse.Y = ScreenMouse.Y - FormCoord.Y - WindowFrame.Border - WindowFrame.Bar - ButtonCoord.Y
 
         'present mouse button location x,y coordinates
         XposMouse03Value.Text = ButtonMouse.X
