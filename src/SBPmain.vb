@@ -1,6 +1,5 @@
 Option Explicit On
 Option Infer Off
-Imports System.Drawing.Drawing2D
 
 Public Class SBPmain
 
